@@ -17,8 +17,7 @@ Namespace My.Resources
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(_resMgr, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("XW507_demo.Resources", GetType(Resources).Assembly)
-                    _resMgr = temp
+                    _resMgr = New Global.System.Resources.ResourceManager("XW507_demo.Resources", GetType(Resources).Assembly)
                 End If
                 Return _resMgr
             End Get
